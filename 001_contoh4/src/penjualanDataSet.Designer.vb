@@ -1278,3 +1278,230 @@ Public Class penjualanDataSet
         End Property
     End Class
 End Class
+
+Namespace penjualanDataSetTableAdapters
+    
+    '''<summary>
+    '''Reads and writes T_Pelg in the database that My.Settings.penjualanConnectionString names.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class T_PelgTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.System.Data.Odbc.OdbcDataAdapter
+        
+        Private _clearBeforeFill As Boolean = true
+        
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.Odbc.OdbcDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        Private Sub InitAdapter()
+            Dim connection As Global.System.Data.Odbc.OdbcConnection = New Global.System.Data.Odbc.OdbcConnection(Global.contoh4.My.MySettings.Default.penjualanConnectionString)
+            Me._adapter = New Global.System.Data.Odbc.OdbcDataAdapter("SELECT Kode_Pelg, Nama_Pelg, Alamat_Pelg, Kota_Pelg, Telp_Pelg FROM T_Pelg", connection)
+            Me._adapter.InsertCommand = New Global.System.Data.Odbc.OdbcCommand("INSERT INTO T_Pelg (Kode_Pelg, Nama_Pelg, Alamat_Pelg, Kota_Pelg, Telp_Pelg) VALUES (?, ?, ?, ?, ?)", connection)
+            Me._adapter.UpdateCommand = New Global.System.Data.Odbc.OdbcCommand("UPDATE T_Pelg SET Kode_Pelg = ?, Nama_Pelg = ?, Alamat_Pelg = ?, Kota_Pelg = ?, Telp_Pelg = ? WHERE Kode_Pelg = ?", connection)
+            Me._adapter.DeleteCommand = New Global.System.Data.Odbc.OdbcCommand("DELETE FROM T_Pelg WHERE Kode_Pelg = ?", connection)
+            For Each command As Global.System.Data.Odbc.OdbcCommand In New Global.System.Data.Odbc.OdbcCommand() {Me._adapter.InsertCommand, Me._adapter.UpdateCommand}
+                command.Parameters.Add("Kode_Pelg", Global.System.Data.Odbc.OdbcType.VarChar, 10, "Kode_Pelg")
+                command.Parameters.Add("Nama_Pelg", Global.System.Data.Odbc.OdbcType.VarChar, 50, "Nama_Pelg")
+                command.Parameters.Add("Alamat_Pelg", Global.System.Data.Odbc.OdbcType.VarChar, 50, "Alamat_Pelg")
+                command.Parameters.Add("Kota_Pelg", Global.System.Data.Odbc.OdbcType.VarChar, 30, "Kota_Pelg")
+                command.Parameters.Add("Telp_Pelg", Global.System.Data.Odbc.OdbcType.VarChar, 30, "Telp_Pelg")
+            Next
+            For Each command As Global.System.Data.Odbc.OdbcCommand In New Global.System.Data.Odbc.OdbcCommand() {Me._adapter.UpdateCommand, Me._adapter.DeleteCommand}
+                command.Parameters.Add("Original_Kode_Pelg", Global.System.Data.Odbc.OdbcType.VarChar, 10, "Kode_Pelg").SourceVersion = Global.System.Data.DataRowVersion.Original
+            Next
+        End Sub
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As penjualanDataSet.T_PelgDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Reads and writes T_Brg in the database that My.Settings.penjualanConnectionString names.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class T_BrgTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.System.Data.Odbc.OdbcDataAdapter
+        
+        Private _clearBeforeFill As Boolean = true
+        
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.Odbc.OdbcDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        Private Sub InitAdapter()
+            Dim connection As Global.System.Data.Odbc.OdbcConnection = New Global.System.Data.Odbc.OdbcConnection(Global.contoh4.My.MySettings.Default.penjualanConnectionString)
+            Me._adapter = New Global.System.Data.Odbc.OdbcDataAdapter("SELECT Kode_Brg, Nama_Brg, Satuan, Harga, Stok FROM T_Brg", connection)
+            Me._adapter.InsertCommand = New Global.System.Data.Odbc.OdbcCommand("INSERT INTO T_Brg (Kode_Brg, Nama_Brg, Satuan, Harga, Stok) VALUES (?, ?, ?, ?, ?)", connection)
+            Me._adapter.UpdateCommand = New Global.System.Data.Odbc.OdbcCommand("UPDATE T_Brg SET Kode_Brg = ?, Nama_Brg = ?, Satuan = ?, Harga = ?, Stok = ? WHERE Kode_Brg = ?", connection)
+            Me._adapter.DeleteCommand = New Global.System.Data.Odbc.OdbcCommand("DELETE FROM T_Brg WHERE Kode_Brg = ?", connection)
+            For Each command As Global.System.Data.Odbc.OdbcCommand In New Global.System.Data.Odbc.OdbcCommand() {Me._adapter.InsertCommand, Me._adapter.UpdateCommand}
+                command.Parameters.Add("Kode_Brg", Global.System.Data.Odbc.OdbcType.VarChar, 10, "Kode_Brg")
+                command.Parameters.Add("Nama_Brg", Global.System.Data.Odbc.OdbcType.VarChar, 100, "Nama_Brg")
+                command.Parameters.Add("Satuan", Global.System.Data.Odbc.OdbcType.VarChar, 255, "Satuan")
+                'The SQLite driver binds no OdbcType.Decimal; Harga goes as Double.
+                command.Parameters.Add("Harga", Global.System.Data.Odbc.OdbcType.Double, 0, "Harga")
+                command.Parameters.Add("Stok", Global.System.Data.Odbc.OdbcType.Int, 0, "Stok")
+            Next
+            For Each command As Global.System.Data.Odbc.OdbcCommand In New Global.System.Data.Odbc.OdbcCommand() {Me._adapter.UpdateCommand, Me._adapter.DeleteCommand}
+                command.Parameters.Add("Original_Kode_Brg", Global.System.Data.Odbc.OdbcType.VarChar, 10, "Kode_Brg").SourceVersion = Global.System.Data.DataRowVersion.Original
+            Next
+        End Sub
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As penjualanDataSet.T_BrgDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Writes the changes of a penjualanDataSet through the table adapters it is given, in one transaction.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _updateOrder As UpdateOrderOption
+        
+        Private _t_PelgTableAdapter As T_PelgTableAdapter
+        
+        Private _t_BrgTableAdapter As T_BrgTableAdapter
+        
+        Private _backupDataSetBeforeUpdate As Boolean
+        
+        Public Property UpdateOrder() As UpdateOrderOption
+            Get
+                Return Me._updateOrder
+            End Get
+            Set
+                Me._updateOrder = value
+            End Set
+        End Property
+        
+        Public Property T_PelgTableAdapter() As T_PelgTableAdapter
+            Get
+                Return Me._t_PelgTableAdapter
+            End Get
+            Set
+                Me._t_PelgTableAdapter = value
+            End Set
+        End Property
+        
+        Public Property T_BrgTableAdapter() As T_BrgTableAdapter
+            Get
+                Return Me._t_BrgTableAdapter
+            End Get
+            Set
+                Me._t_BrgTableAdapter = value
+            End Set
+        End Property
+        
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+            Get
+                Return Me._backupDataSetBeforeUpdate
+            End Get
+            Set
+                Me._backupDataSetBeforeUpdate = value
+            End Set
+        End Property
+        
+        '''<summary>
+        '''Writes the inserted, changed and deleted rows of each table that has an adapter, in the
+        '''order UpdateOrder names; returns the count written. When the database refuses a row,
+        '''nothing is written and every row keeps its changes.
+        '''</summary>
+        Public Overridable Function UpdateAll(ByVal dataSet As penjualanDataSet) As Integer
+            If (dataSet Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("dataSet")
+            End If
+            Dim adapters As New Global.System.Collections.Generic.Dictionary(Of Global.System.Data.DataTable, Global.System.Data.Odbc.OdbcDataAdapter)
+            If (Not (Me._t_PelgTableAdapter) Is Nothing) Then
+                adapters.Add(dataSet.T_Pelg, Me._t_PelgTableAdapter.Adapter)
+            End If
+            If (Not (Me._t_BrgTableAdapter) Is Nothing) Then
+                adapters.Add(dataSet.T_Brg, Me._t_BrgTableAdapter.Adapter)
+            End If
+            If (adapters.Count = 0) Then
+                Return 0
+            End If
+            Dim connection As Global.System.Data.Odbc.OdbcConnection = Global.System.Linq.Enumerable.First(adapters.Values).SelectCommand.Connection
+            connection.Open
+            Dim transaction As Global.System.Data.Odbc.OdbcTransaction = connection.BeginTransaction
+            Dim written As New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)
+            Dim result As Integer = 0
+            Try
+                For Each state As Global.System.Data.DataViewRowState In New Global.System.Data.DataViewRowState() {Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.ModifiedCurrent, Global.System.Data.DataViewRowState.Deleted}
+                    For Each pair As Global.System.Collections.Generic.KeyValuePair(Of Global.System.Data.DataTable, Global.System.Data.Odbc.OdbcDataAdapter) In adapters
+                        Dim rows() As Global.System.Data.DataRow = pair.Key.Select(Nothing, Nothing, state)
+                        For Each command As Global.System.Data.Odbc.OdbcCommand In New Global.System.Data.Odbc.OdbcCommand() {pair.Value.InsertCommand, pair.Value.UpdateCommand, pair.Value.DeleteCommand}
+                            command.Connection = connection
+                            command.Transaction = transaction
+                        Next
+                        pair.Value.AcceptChangesDuringUpdate = false
+                        written.AddRange(rows)
+                        result = (result + pair.Value.Update(rows))
+                    Next
+                Next
+                transaction.Commit
+            Catch
+                transaction.Rollback
+                Throw
+            Finally
+                connection.Close
+            End Try
+            For Each row As Global.System.Data.DataRow In written
+                row.AcceptChanges
+            Next
+            Return result
+        End Function
+        
+        '''<summary>
+        '''The order in which UpdateAll writes rows.
+        '''</summary>
+        Public Enum UpdateOrderOption
+            
+            InsertUpdateDelete = 0
+        End Enum
+    End Class
+End Namespace
