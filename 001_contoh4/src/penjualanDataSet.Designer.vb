@@ -1462,25 +1462,23 @@ Namespace penjualanDataSetTableAdapters
             If (Not (Me._t_BrgTableAdapter) Is Nothing) Then
                 adapters.Add(dataSet.T_Brg, Me._t_BrgTableAdapter.Adapter)
             End If
-            If (adapters.Count = 0) Then
+            Dim changes As Global.System.Data.DataSet = dataSet.GetChanges
+            If ((adapters.Count = 0) OrElse (changes Is Nothing)) Then
                 Return 0
             End If
             Dim connection As Global.System.Data.Odbc.OdbcConnection = Global.System.Linq.Enumerable.First(adapters.Values).SelectCommand.Connection
             connection.Open
             Dim transaction As Global.System.Data.Odbc.OdbcTransaction = connection.BeginTransaction
-            Dim written As New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)
             Dim result As Integer = 0
             Try
+                'The adapters write a copy of the changes, so that a refused row leaves every row as it was.
                 For Each state As Global.System.Data.DataViewRowState In New Global.System.Data.DataViewRowState() {Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.ModifiedCurrent, Global.System.Data.DataViewRowState.Deleted}
                     For Each pair As Global.System.Collections.Generic.KeyValuePair(Of Global.System.Data.DataTable, Global.System.Data.Odbc.OdbcDataAdapter) In adapters
-                        Dim rows() As Global.System.Data.DataRow = pair.Key.Select(Nothing, Nothing, state)
                         For Each command As Global.System.Data.Odbc.OdbcCommand In New Global.System.Data.Odbc.OdbcCommand() {pair.Value.InsertCommand, pair.Value.UpdateCommand, pair.Value.DeleteCommand}
                             command.Connection = connection
                             command.Transaction = transaction
                         Next
-                        pair.Value.AcceptChangesDuringUpdate = false
-                        written.AddRange(rows)
-                        result = (result + pair.Value.Update(rows))
+                        result = (result + pair.Value.Update(changes.Tables(pair.Key.TableName).Select(Nothing, Nothing, state)))
                     Next
                 Next
                 transaction.Commit
@@ -1490,8 +1488,8 @@ Namespace penjualanDataSetTableAdapters
             Finally
                 connection.Close
             End Try
-            For Each row As Global.System.Data.DataRow In written
-                row.AcceptChanges
+            For Each table As Global.System.Data.DataTable In adapters.Keys
+                table.AcceptChanges
             Next
             Return result
         End Function
