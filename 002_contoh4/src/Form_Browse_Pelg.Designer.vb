@@ -200,6 +200,7 @@ Partial Class Form_Browse_Pelg
         '
         'T_PelgDataGridView
         '
+        Me.T_PelgDataGridView.AllowUserToAddRows = False
         Me.T_PelgDataGridView.AutoGenerateColumns = False
         Me.T_PelgDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.T_PelgDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5})

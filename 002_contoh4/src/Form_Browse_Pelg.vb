@@ -8,11 +8,7 @@ Public Class Form_Browse_Pelg
     End Sub
 
     Private Sub Form_Browse_Pelg_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Mono's grid shows none of the filled rows and adds a blank one when the first rows
-        ' arrive while its new-row line is there; that line comes back after Fill.
-        Me.T_PelgDataGridView.AllowUserToAddRows = False
         Me.T_PelgTableAdapter.Fill(Me.PenjualanDataSet.T_Pelg)
-        Me.T_PelgDataGridView.AllowUserToAddRows = True
 
     End Sub
 End Class
