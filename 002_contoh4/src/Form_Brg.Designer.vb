@@ -337,6 +337,7 @@ Partial Class Form_Brg
         '
         'T_BrgDataGridView
         '
+        Me.T_BrgDataGridView.AllowUserToAddRows = False
         Me.T_BrgDataGridView.AutoGenerateColumns = False
         Me.T_BrgDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.T_BrgDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5})

@@ -13,10 +13,14 @@ Friend Class Form_Brg
     End Sub
 
     Private Sub Form_Brg_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.T_BrgTableAdapter.Fill(Me.PenjualanDataSet.T_Brg)
 
     End Sub
 
     Private Sub T_BrgBindingNavigatorSaveItem_Click_2(sender As Object, e As EventArgs) Handles T_BrgBindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.T_BrgBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.PenjualanDataSet)
 
     End Sub
 End Class
