@@ -11,9 +11,9 @@ Public MustInherit Class DatabaseTest
     Implements IDisposable
 
     Private ReadOnly startFolder As String = Environment.CurrentDirectory
+    Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
 
     Protected Sub New()
-        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
         Dim schema As String = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "penjualan.sql"))
         Environment.CurrentDirectory = folder
@@ -53,5 +53,6 @@ Public MustInherit Class DatabaseTest
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Environment.CurrentDirectory = startFolder
+        Directory.Delete(folder, True)
     End Sub
 End Class
