@@ -1452,9 +1452,6 @@ Namespace penjualanDataSetTableAdapters
         '''nothing is written and every row keeps its changes.
         '''</summary>
         Public Overridable Function UpdateAll(ByVal dataSet As penjualanDataSet) As Integer
-            If (dataSet Is Nothing) Then
-                Throw New Global.System.ArgumentNullException("dataSet")
-            End If
             Dim adapters As New Global.System.Collections.Generic.Dictionary(Of Global.System.Data.DataTable, Global.System.Data.Odbc.OdbcDataAdapter)
             If (Not (Me._t_PelgTableAdapter) Is Nothing) Then
                 adapters.Add(dataSet.T_Pelg, Me._t_PelgTableAdapter.Adapter)
