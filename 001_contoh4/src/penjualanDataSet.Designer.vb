@@ -1312,7 +1312,7 @@ Namespace penjualanDataSetTableAdapters
         End Property
         
         Private Sub InitAdapter()
-            Dim connection As Global.System.Data.Odbc.OdbcConnection = New Global.System.Data.Odbc.OdbcConnection(Global.contoh4.My.MySettings.Default.penjualanConnectionString)
+            Dim connection As Global.System.Data.Odbc.OdbcConnection = New Global.System.Data.Odbc.OdbcConnection(Global.contoh4.My.MySettings.Default.penjualanConnectionString.Replace("|DataDirectory|", Global.System.AppDomain.CurrentDomain.BaseDirectory))
             Me._adapter = New Global.System.Data.Odbc.OdbcDataAdapter("SELECT Kode_Pelg, Nama_Pelg, Alamat_Pelg, Kota_Pelg, Telp_Pelg FROM T_Pelg", connection)
             Me._adapter.InsertCommand = New Global.System.Data.Odbc.OdbcCommand("INSERT INTO T_Pelg (Kode_Pelg, Nama_Pelg, Alamat_Pelg, Kota_Pelg, Telp_Pelg) VALUES (?, ?, ?, ?, ?)", connection)
             Me._adapter.UpdateCommand = New Global.System.Data.Odbc.OdbcCommand("UPDATE T_Pelg SET Kode_Pelg = ?, Nama_Pelg = ?, Alamat_Pelg = ?, Kota_Pelg = ?, Telp_Pelg = ? WHERE Kode_Pelg = ?", connection)
@@ -1368,7 +1368,7 @@ Namespace penjualanDataSetTableAdapters
         End Property
         
         Private Sub InitAdapter()
-            Dim connection As Global.System.Data.Odbc.OdbcConnection = New Global.System.Data.Odbc.OdbcConnection(Global.contoh4.My.MySettings.Default.penjualanConnectionString)
+            Dim connection As Global.System.Data.Odbc.OdbcConnection = New Global.System.Data.Odbc.OdbcConnection(Global.contoh4.My.MySettings.Default.penjualanConnectionString.Replace("|DataDirectory|", Global.System.AppDomain.CurrentDomain.BaseDirectory))
             Me._adapter = New Global.System.Data.Odbc.OdbcDataAdapter("SELECT Kode_Brg, Nama_Brg, Satuan, Harga, Stok FROM T_Brg", connection)
             Me._adapter.InsertCommand = New Global.System.Data.Odbc.OdbcCommand("INSERT INTO T_Brg (Kode_Brg, Nama_Brg, Satuan, Harga, Stok) VALUES (?, ?, ?, ?, ?)", connection)
             Me._adapter.UpdateCommand = New Global.System.Data.Odbc.OdbcCommand("UPDATE T_Brg SET Kode_Brg = ?, Nama_Brg = ?, Satuan = ?, Harga = ?, Stok = ? WHERE Kode_Brg = ?", connection)

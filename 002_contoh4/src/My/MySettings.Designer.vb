@@ -47,7 +47,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Driver=SQLite3;Database=penjualan.db")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Driver=SQLite3;Database=|DataDirectory|/penjualan.db")>  _
         Public ReadOnly Property penjualanConnectionString() As String
             Get
                 Return CType(Me("penjualanConnectionString"),String)
